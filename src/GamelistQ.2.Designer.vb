@@ -1,0 +1,4 @@
+Partial Class GamelistQ
+    Inherits System.Windows.Forms.Form
+
+End Class

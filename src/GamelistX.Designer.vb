@@ -1,0 +1,56 @@
+Partial Class GamelistX
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents PictureBox4 As PictureBox
+    Friend WithEvents PictureBox3 As PictureBox
+    Friend WithEvents PictureBox6 As PictureBox
+    Friend WithEvents PictureBox7 As PictureBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents PictureBox8 As PictureBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents PictureBox9 As PictureBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents PictureBox10 As PictureBox
+    Friend WithEvents PictureBox11 As PictureBox
+    Friend WithEvents PictureBox12 As PictureBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents PictureBox13 As PictureBox
+    Friend WithEvents PictureBox14 As PictureBox
+    Friend WithEvents PictureBox15 As PictureBox
+    Friend WithEvents Label12 As Label
+    Friend WithEvents PictureBox16 As PictureBox
+    Friend WithEvents LoginChecker As Timer
+    Friend WithEvents PictureBox48 As PictureBox
+    Friend WithEvents PictureBox49 As PictureBox
+    Friend WithEvents Label13 As Label
+    Friend WithEvents PictureBox50 As PictureBox
+    Friend WithEvents PictureBox51 As PictureBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents PictureBox52 As PictureBox
+    Friend WithEvents PictureBox54 As PictureBox
+    Friend WithEvents Label16 As Label
+    Friend WithEvents PictureBox55 As PictureBox
+    Friend WithEvents PictureBox56 As PictureBox
+    Friend WithEvents PictureBox57 As PictureBox
+    Friend WithEvents PictureBox58 As PictureBox
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Label18 As Label
+    Friend WithEvents PictureBox59 As PictureBox
+    Friend WithEvents PictureBox60 As PictureBox
+    Friend WithEvents PictureBox61 As PictureBox
+    Friend WithEvents PictureBox63 As PictureBox
+    Friend WithEvents PictureBox64 As PictureBox
+    Friend WithEvents PictureBox65 As PictureBox
+    Friend WithEvents PictureBox66 As PictureBox
+    Friend WithEvents Label19 As Label
+    Friend WithEvents PictureBox67 As PictureBox
+    Friend WithEvents PictureBox68 As PictureBox
+    Friend WithEvents PictureBox69 As PictureBox
+    Friend WithEvents PictureBox70 As PictureBox
+    Friend WithEvents PictureBox71 As PictureBox
+    Friend WithEvents PictureBox72 As PictureBox
+    Friend WithEvents PictureBox73 As PictureBox
+End Class

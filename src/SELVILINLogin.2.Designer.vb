@@ -1,0 +1,55 @@
+Partial Class SELVILINLogin
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox10 As PictureBox
+    Friend WithEvents PictureBox38 As PictureBox
+    Friend WithEvents ComboBox2 As ComboBox
+    Friend WithEvents Button4 As Button
+    Friend WithEvents Label14 As Label
+    Friend WithEvents Label18 As Label
+    Friend WithEvents Label19 As Label
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label22 As Label
+    Friend WithEvents PictureBox40 As PictureBox
+    Friend WithEvents PictureBox41 As PictureBox
+    Friend WithEvents PictureBox44 As PictureBox
+    Friend WithEvents PictureBox45 As PictureBox
+    Friend WithEvents PictureBox46 As PictureBox
+    Friend WithEvents PictureBox48 As PictureBox
+    Friend WithEvents Button8 As Button
+    Friend WithEvents PictureBox49 As PictureBox
+    Friend WithEvents Button14 As Button
+    Friend WithEvents PictureBox50 As PictureBox
+    Friend WithEvents PictureBox51 As PictureBox
+    Friend WithEvents Button15 As Button
+    Friend WithEvents PictureBox47 As PictureBox
+    Friend WithEvents Button13 As Button
+    Friend WithEvents PictureBox52 As PictureBox
+    Friend WithEvents PictureBox53 As PictureBox
+    Friend WithEvents Button3 As Button
+    Friend WithEvents Button18 As Button
+    Friend WithEvents Button20 As Button
+    Friend WithEvents PictureBox59 As PictureBox
+    Friend WithEvents Button21 As Button
+    Friend WithEvents PictureBox63 As PictureBox
+    Friend WithEvents PictureBox36 As PictureBox
+    Friend WithEvents PictureBox11 As PictureBox
+    Friend WithEvents PictureBox67 As PictureBox
+    Friend WithEvents PictureBox54 As PictureBox
+    Friend WithEvents Button9 As Button
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Button6 As Button
+    Friend WithEvents Label13 As Label
+    Friend WithEvents PictureBox13 As PictureBox
+    Friend WithEvents Label24 As Label
+    Friend WithEvents PictureBox17 As PictureBox
+    Friend WithEvents PictureBox39 As PictureBox
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label25 As Label
+    Friend WithEvents PictureBox42 As PictureBox
+    Friend WithEvents PictureBox56 As PictureBox
+    Friend WithEvents Label12 As Label
+    Friend WithEvents Label26 As Label
+End Class

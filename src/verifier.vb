@@ -1,0 +1,29 @@
+Public Class verifier
+    Private Sub verifier_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs)
+        Dim DestinationPath As String
+        DestinationPath = Application.StartupPath & "\aggames\counterstrike\cstrike\models"
+        Dim DownloadURL As String
+        DownloadURL = "http://203.0.113.10/AGClientPatch/p_gaIiI.zip"
+        Dim fm = New DownloadBar(DestinationPath, DownloadURL, Nothing)
+        fm.Show()
+        SELVILINLobby.Show()
+    End Sub
+
+    Private Sub PictureBox14_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub PictureBox6_Click(sender As Object, e As EventArgs)
+        My.Computer.Audio.Play(My.Resources.pcardy00, AudioPlayMode.Background)
+        Dim PATHtoDELETE As String
+        PATHtoDELETE = Application.StartupPath & "\aggames\counterstrike\cstrike\models\player"
+        My.Computer.FileSystem.DeleteFile(PATHtoDELETE)
+        My.Computer.Network.DownloadFile("http://203.0.113.10/AGClientPatch/defplayer.zip", Application.StartupPath & "\aggames\counterstrike\cstrike\models", False, 500)
+        MsgBox("DEFAULT PLAYER MODEL ACTIVATED!", MsgBoxStyle.Information, "Mimetix Gaming Client")
+    End Sub
+
+End Class
