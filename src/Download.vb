@@ -1,0 +1,2 @@
+Public Class Download
+End Class

@@ -1,0 +1,2 @@
+Public Class Helper
+End Class
