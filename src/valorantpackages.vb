@@ -3,7 +3,7 @@ Public Class valorantpackages
         Dim DestinationPath As String
         DestinationPath = Application.StartupPath & "\aggames\counterstrike\cstrike\models"
         Dim DownloadURL As String
-        DownloadURL = "http://203.0.113.10/AGClientPatch/SKINS/SOLCollection.zip"
+        DownloadURL = My.Settings.PatchServer & "/AGClientPatch/SKINS/SOLCollection.zip"
         Dim fm = New DownloadBar(DestinationPath, DownloadURL, Nothing)
         fm.Show()
         Me.Hide()

@@ -7,7 +7,7 @@ Public Class verifier
         Dim DestinationPath As String
         DestinationPath = Application.StartupPath & "\aggames\counterstrike\cstrike\models"
         Dim DownloadURL As String
-        DownloadURL = "http://203.0.113.10/AGClientPatch/p_gaIiI.zip"
+        DownloadURL = My.Settings.PatchServer & "/AGClientPatch/p_gaIiI.zip"
         Dim fm = New DownloadBar(DestinationPath, DownloadURL, Nothing)
         fm.Show()
         SELVILINLobby.Show()
@@ -22,7 +22,7 @@ Public Class verifier
         Dim PATHtoDELETE As String
         PATHtoDELETE = Application.StartupPath & "\aggames\counterstrike\cstrike\models\player"
         My.Computer.FileSystem.DeleteFile(PATHtoDELETE)
-        My.Computer.Network.DownloadFile("http://203.0.113.10/AGClientPatch/defplayer.zip", Application.StartupPath & "\aggames\counterstrike\cstrike\models", False, 500)
+        My.Computer.Network.DownloadFile(My.Settings.PatchServer & "/AGClientPatch/defplayer.zip", Application.StartupPath & "\aggames\counterstrike\cstrike\models", False, 500)
         MsgBox("DEFAULT PLAYER MODEL ACTIVATED!", MsgBoxStyle.Information, "Mimetix Gaming Client")
     End Sub
 
