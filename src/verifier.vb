@@ -3,7 +3,7 @@ Public Class verifier
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim DestinationPath As String
         DestinationPath = Application.StartupPath & "\aggames\counterstrike\cstrike\models"
         Dim DownloadURL As String
@@ -17,12 +17,14 @@ Public Class verifier
 
     End Sub
 
-    Private Sub PictureBox6_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox6_Click(sender As Object, e As EventArgs) Handles PictureBox6.Click
         My.Computer.Audio.Play(My.Resources.pcardy00, AudioPlayMode.Background)
         Dim PATHtoDELETE As String
         PATHtoDELETE = Application.StartupPath & "\aggames\counterstrike\cstrike\models\player"
-        My.Computer.FileSystem.DeleteFile(PATHtoDELETE)
-        My.Computer.Network.DownloadFile(My.Settings.PatchServer & "/AGClientPatch/defplayer.zip", Application.StartupPath & "\aggames\counterstrike\cstrike\models", False, 500)
+        My.Computer.FileSystem.DeleteDirectory(PATHtoDELETE, FileIO.DeleteDirectoryOption.DeleteAllContents)
+        My.Computer.Network.DownloadFile(My.Settings.PatchServer & "/AGClientPatch/defplayer.zip", Application.StartupPath & "\aggames\counterstrike\cstrike\models\defplayer.zip", False, 500)
+        IO.Compression.ZipFile.ExtractToDirectory(Application.StartupPath & "\aggames\counterstrike\cstrike\models\defplayer.zip", Application.StartupPath & "\aggames\counterstrike\cstrike\models")
+        My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\aggames\counterstrike\cstrike\models\defplayer.zip")
         MsgBox("DEFAULT PLAYER MODEL ACTIVATED!", MsgBoxStyle.Information, "Mimetix Gaming Client")
     End Sub
 

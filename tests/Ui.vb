@@ -32,8 +32,10 @@ Public Class StubServer
         Next
     End Sub
 
+    ''' <summary>Stops the server and removes the aggames folder that the tests filled beside the test host.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         Server.Kill()
+        If Directory.Exists(Games) Then Directory.Delete(Games, True)
     End Sub
 End Class
 
