@@ -69,36 +69,36 @@ Partial Class KnifeValorant
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.FlowLayoutPanel1 = New FlowLayoutPanel() With {.Dock = DockStyle.Fill, .AutoScroll = True}
-        Me.Label2 = New Label() With {.Name = "Label2", .Text = "Label2", .Cursor = Cursors.Hand}
-        Me.Label3 = New Label() With {.Name = "Label3", .Text = "Label3", .Cursor = Cursors.Hand}
-        Me.PictureBox1 = New PictureBox() With {.Name = "PictureBox1", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox2 = New PictureBox() With {.Name = "PictureBox2", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox3 = New PictureBox() With {.Name = "PictureBox3", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox4 = New PictureBox() With {.Name = "PictureBox4", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox5 = New PictureBox() With {.Name = "PictureBox5", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox6 = New PictureBox() With {.Name = "PictureBox6", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox7 = New PictureBox() With {.Name = "PictureBox7", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox8 = New PictureBox() With {.Name = "PictureBox8", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox9 = New PictureBox() With {.Name = "PictureBox9", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox10 = New PictureBox() With {.Name = "PictureBox10", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox11 = New PictureBox() With {.Name = "PictureBox11", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox12 = New PictureBox() With {.Name = "PictureBox12", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox13 = New PictureBox() With {.Name = "PictureBox13", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox14 = New PictureBox() With {.Name = "PictureBox14", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox15 = New PictureBox() With {.Name = "PictureBox15", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox16 = New PictureBox() With {.Name = "PictureBox16", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox17 = New PictureBox() With {.Name = "PictureBox17", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox18 = New PictureBox() With {.Name = "PictureBox18", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox19 = New PictureBox() With {.Name = "PictureBox19", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox20 = New PictureBox() With {.Name = "PictureBox20", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox21 = New PictureBox() With {.Name = "PictureBox21", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox22 = New PictureBox() With {.Name = "PictureBox22", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox23 = New PictureBox() With {.Name = "PictureBox23", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox24 = New PictureBox() With {.Name = "PictureBox24", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox25 = New PictureBox() With {.Name = "PictureBox25", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox26 = New PictureBox() With {.Name = "PictureBox26", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox27 = New PictureBox() With {.Name = "PictureBox27", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
-        Me.PictureBox28 = New PictureBox() With {.Name = "PictureBox28", .BorderStyle = BorderStyle.FixedSingle, .Cursor = Cursors.Hand}
+        Me.Label2 = New Label() With {.Name = "Label2", .Text = "Label2"}
+        Me.Label3 = New Label() With {.Name = "Label3", .Text = "Label3"}
+        Me.PictureBox1 = New PictureBox() With {.Name = "PictureBox1", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox2 = New PictureBox() With {.Name = "PictureBox2", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox3 = New PictureBox() With {.Name = "PictureBox3", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox4 = New PictureBox() With {.Name = "PictureBox4", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox5 = New PictureBox() With {.Name = "PictureBox5", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox6 = New PictureBox() With {.Name = "PictureBox6", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox7 = New PictureBox() With {.Name = "PictureBox7", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox8 = New PictureBox() With {.Name = "PictureBox8", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox9 = New PictureBox() With {.Name = "PictureBox9", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox10 = New PictureBox() With {.Name = "PictureBox10", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox11 = New PictureBox() With {.Name = "PictureBox11", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox12 = New PictureBox() With {.Name = "PictureBox12", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox13 = New PictureBox() With {.Name = "PictureBox13", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox14 = New PictureBox() With {.Name = "PictureBox14", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox15 = New PictureBox() With {.Name = "PictureBox15", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox16 = New PictureBox() With {.Name = "PictureBox16", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox17 = New PictureBox() With {.Name = "PictureBox17", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox18 = New PictureBox() With {.Name = "PictureBox18", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox19 = New PictureBox() With {.Name = "PictureBox19", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox20 = New PictureBox() With {.Name = "PictureBox20", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox21 = New PictureBox() With {.Name = "PictureBox21", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox22 = New PictureBox() With {.Name = "PictureBox22", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox23 = New PictureBox() With {.Name = "PictureBox23", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox24 = New PictureBox() With {.Name = "PictureBox24", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox25 = New PictureBox() With {.Name = "PictureBox25", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox26 = New PictureBox() With {.Name = "PictureBox26", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox27 = New PictureBox() With {.Name = "PictureBox27", .BorderStyle = BorderStyle.FixedSingle}
+        Me.PictureBox28 = New PictureBox() With {.Name = "PictureBox28", .BorderStyle = BorderStyle.FixedSingle}
         Me.FlowLayoutPanel1.Controls.AddRange(New Control() {Me.Label2, Me.Label3, Me.PictureBox1, Me.PictureBox2, Me.PictureBox3, Me.PictureBox4, Me.PictureBox5, Me.PictureBox6, Me.PictureBox7, Me.PictureBox8, Me.PictureBox9, Me.PictureBox10, Me.PictureBox11, Me.PictureBox12, Me.PictureBox13, Me.PictureBox14, Me.PictureBox15, Me.PictureBox16, Me.PictureBox17, Me.PictureBox18, Me.PictureBox19, Me.PictureBox20, Me.PictureBox21, Me.PictureBox22, Me.PictureBox23, Me.PictureBox24, Me.PictureBox25, Me.PictureBox26, Me.PictureBox27, Me.PictureBox28})
         Me.ClientSize = New System.Drawing.Size(800, 450)
         Me.Controls.Add(Me.FlowLayoutPanel1)

@@ -1,4 +1,0 @@
-Partial Class GamelistQ
-    Inherits System.Windows.Forms.Form
-
-End Class
