@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports ObbeRo.My
 
 <Collection("ui")>
@@ -9,9 +10,12 @@ Public Class LobbyTests
     End Sub
 
     <Fact>
-    Public Sub TheLobbyAndBPPACKAGESSKINSButtonsShowTheirForms()
+    Public Sub TheStartOpensTheLobbyWhoseButtonsAndBPPACKAGESSKINSShowTheirForms()
         Run(Server.Url, Sub()
+                            Dim start As New MyApplication()
+                            start.GetType().GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(start, Nothing)
                             Dim lobby = MyProject.Forms.SELVILINLobby
+                            Assert.Same(lobby, start.GetType().GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(start))
                             lobby.Show()
                             For Each button In {lobby.Button1, lobby.Button2, lobby.Button3, lobby.Button4}
                                 Click(button)
